@@ -1,0 +1,34 @@
+Public Class CustomScripts
+    ''' <summary>
+    ''' Must hold an absolute URL before Load, or New Uri throws.
+    ''' </summary>
+    Friend URLFILE As String
+
+    Private Sub CustomScripts_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.WebBrowserConnexion.Navigate(New Uri(URLFILE))
+    End Sub
+    Private Sub TimerControl_Tick(sender As Object, e As EventArgs) Handles TimerControl.Tick
+
+        If Me.WebBrowserConnexion.ReadyState = WebBrowserReadyState.Complete Then
+            Dim objDoc = Me.WebBrowserConnexion.Document
+            Dim TextAreaContent As String = ""
+            Dim TextAreaId As String = ""
+
+            For Each elem As HtmlElement In objDoc.GetElementsByTagName("textarea")
+                TextAreaId = elem.GetAttribute("id")
+                ' A blank code area is skipped, so the box keeps its last text.
+                If elem.InnerText IsNot Nothing AndAlso
+                    elem.InnerText.Trim() <> String.Empty Then
+                    If TextAreaId = "code" Then
+                        TextAreaContent = elem.InnerHtml
+                        ' Assigning only on change keeps the caret and selection from resetting
+                        ' every tick.
+                        If TextAreaContent <> TextBody.Text Then TextBody.Text = TextAreaContent
+                    End If
+                End If
+            Next
+
+        End If
+
+    End Sub
+End Class
