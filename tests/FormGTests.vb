@@ -1,0 +1,58 @@
+Imports CNC_PAD_EXTENSION_EDITOR
+
+''' <summary>
+''' Drives FormG as a user does, each test with a fresh ALLUSERSPROFILE. The modal windows (the file
+''' dialogs and MsgBox) are answered by a timer that ticks inside their message loop.
+''' </summary>
+Public Class FormGTests
+    Implements IDisposable
+
+    Private ReadOnly root As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+    Private ReadOnly form As FormG
+    Private ReadOnly answers As New Timer With {.Interval = 200}
+    ' The path typed into the next file dialog; Nothing cancels it.
+    Private dialogAnswer As String
+    Private ReadOnly messages As New List(Of String)
+
+    Public Sub New()
+        Directory.CreateDirectory(root)
+        Environment.SetEnvironmentVariable("ALLUSERSPROFILE", root)
+        form = New FormG()
+        form.Show()
+        AddHandler answers.Tick, AddressOf Answer
+        answers.Start()
+    End Sub
+
+    Private Sub Answer(sender As Object, e As EventArgs)
+        For Each open As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+            If open.GetType().Name = "MessageBoxForm" Then
+                messages.Add(open.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(open))
+                open.AcceptButton.PerformClick()
+            ElseIf open.GetType().Name = "DialogForm" AndAlso dialogAnswer Is Nothing Then
+                open.CancelButton.PerformClick()
+            ElseIf open.GetType().Name = "DialogForm" Then
+                open.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = dialogAnswer
+                open.AcceptButton.PerformClick()
+            End If
+        Next
+    End Sub
+
+    Private Function UserPath(ParamArray parts As String()) As String
+        Return Path.Combine({root, "CNC_PAD"}.Concat(parts).ToArray())
+    End Function
+
+    <Fact>
+    Public Sub StartMakesTheUserFolders()
+        Assert.Equal("CNC PAD Extensions creator", form.Text)
+        Assert.Equal(root & "\CNC_PAD", WriteTxt.UserFolder)
+        For Each folder In {"dataparams", "plugins", "Temp", "RenderHTML"}
+            Assert.True(Directory.Exists(UserPath(folder)), folder)
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        answers.Dispose()
+        form.Dispose()
+        Directory.Delete(root, True)
+    End Sub
+End Class
