@@ -50,6 +50,51 @@ Public Class FormGTests
         Next
     End Sub
 
+    <Fact>
+    Public Sub OverviewWritesThePageAndOpensIt()
+        form.TextName.Text = " My Pocket-1 "
+        form.Var1.Text = "Radius R"
+        form.Defaut1.Text = "2.5"
+        form.Var2.Text = "Depth"
+        form.Defaut2.Text = "-3"
+        form.Var3.Text = ""
+        form.result.Text = "G77 R{1} X{2}" & vbCrLf & "G80"
+        form.CheckPartview.Checked = True
+
+        form.Button1.PerformClick()
+
+        Dim html = File.ReadAllText(UserPath("RenderHTML", "My_Pocket_1.html"))
+        Assert.Contains("<title> My Pocket-1 </title>", html)
+        Assert.Contains("<input id=""Var1"" type=""text"" value=""2.5"" />", html)
+        Assert.Contains("<input id=""Var2"" type=""text"" value=""-3"" />", html)
+        Assert.DoesNotContain("id=""Var3""", html)
+        Assert.Contains("var Var3 = '';", html)
+        Assert.Contains("<partview></partview>", html)
+        Assert.Contains("src=""My_Pocket_1.jpg""", html)
+        Assert.Contains("var code = ""G77 R{1} X{2}"" + ';\r' + ""G80"" + ';\r' + '';", html)
+        Assert.Equal(File.ReadAllBytes(Path.Combine(Application.StartupPath, "base_html", "temp.jpg")),
+                     File.ReadAllBytes(UserPath("RenderHTML", "My_Pocket_1.jpg")))
+        Dim preview = Application.OpenForms.OfType(Of CustomScripts)().Single()
+        Assert.Equal("Module Name", preview.Text)
+        preview.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ExportSavesTheZipOnlyOnOk()
+        Dim zipPath = Path.Combine(root, "out.zip")
+        form.BtnGenerate.PerformClick()
+        Assert.False(File.Exists(zipPath))
+        Assert.Empty(messages)
+
+        dialogAnswer = zipPath
+        form.BtnGenerate.PerformClick()
+
+        Using zip = Ionic.Zip.ZipFile.Read(zipPath)
+            Assert.Equal({"CNC.html", "CNC.jpg"}, zip.EntryFileNames.OrderBy(Function(n) n))
+        End Using
+        Assert.Equal({"Export OK"}, messages)
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         answers.Dispose()
         form.Dispose()
