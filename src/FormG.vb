@@ -14,7 +14,7 @@ Public Class FormG
 
         imageSrc = aquisitionFichiersExt.aquerirImg()
         If File.Exists(WriteTxt.UserFolder & "\Temp\" & imageSrc) Then
-            PictureOverview.Image = Image.FromFile(WriteTxt.UserFolder & "\Temp\" & imageSrc)
+            PictureOverview.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(WriteTxt.UserFolder & "\Temp\" & imageSrc)))
             FileCopy(WriteTxt.UserFolder & "\Temp\" & imageSrc, WriteTxt.UserFolder & "\Temp\" & NameRatio() & ".jpg")
         End If
     End Sub

@@ -52,8 +52,9 @@ Module aquisitionFichiersExt
     Function nomFichier(ByVal nomcomplet As String) As String
         If Dir(nomcomplet) <> "" Then
             Dim ls() As String
-            ' Keeps the text after the last backslash, e.g. "C:\img\a.jpg" gives "a.jpg".
-            ls = Split(nomcomplet, "\", -1, CompareMethod.Text)
+            ' Keeps the text after the last backslash or slash, e.g. "C:\img\a.jpg" or "/img/a.jpg"
+            ' gives "a.jpg".
+            ls = Split(Replace(nomcomplet, "/", "\"), "\", -1, CompareMethod.Text)
             Return ls(UBound(ls))
         Else
             MsgBox("Le fichier n'existe pas : " + nomcomplet)

@@ -95,6 +95,26 @@ Public Class FormGTests
         Assert.Equal({"Export OK"}, messages)
     End Sub
 
+    <Fact>
+    Public Sub SelectImageCopiesAndShowsIt()
+        form.BtnSelectImage.PerformClick()
+        Assert.Null(form.PictureOverview.Image)
+
+        dialogAnswer = Path.Combine(root, "pocket.jpg")
+        Using picture As New Bitmap(8, 8)
+            picture.Save(dialogAnswer, Imaging.ImageFormat.Jpeg)
+        End Using
+        form.BtnSelectImage.PerformClick()
+
+        Assert.NotNull(form.PictureOverview.Image)
+        Dim chosen = File.ReadAllBytes(dialogAnswer)
+        Assert.Equal(chosen, File.ReadAllBytes(UserPath("Temp", "pocket.jpg")))
+        Assert.Equal(chosen, File.ReadAllBytes(UserPath("Temp", "CNC.jpg")))
+        ' The page then takes the chosen image instead of the default one.
+        form.GenerateHTMLExtension()
+        Assert.Equal(chosen, File.ReadAllBytes(UserPath("RenderHTML", "CNC.jpg")))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         answers.Dispose()
         form.Dispose()
