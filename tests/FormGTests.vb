@@ -1,5 +1,3 @@
-Imports CNC_PAD_EXTENSION_EDITOR
-
 ''' <summary>
 ''' Drives FormG as a user does, each test with a fresh ALLUSERSPROFILE. The modal windows (the file
 ''' dialogs and MsgBox) are answered by a timer that ticks inside their message loop.
