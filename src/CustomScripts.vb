@@ -16,11 +16,12 @@ Public Class CustomScripts
 
             For Each elem As HtmlElement In objDoc.GetElementsByTagName("textarea")
                 TextAreaId = elem.GetAttribute("id")
-                ' A blank code area is skipped, so the box keeps its last text.
-                If elem.InnerText IsNot Nothing AndAlso
-                    elem.InnerText.Trim() <> String.Empty Then
+                ' A blank code area is skipped, so the box keeps its last text. The DOM value is the
+                ' code as the page shows it, unescaped and with the edits made in the page.
+                If elem.DomElement.value IsNot Nothing AndAlso
+                    elem.DomElement.value.Trim() <> String.Empty Then
                     If TextAreaId = "code" Then
-                        TextAreaContent = elem.InnerHtml
+                        TextAreaContent = elem.DomElement.value
                         ' Assigning only on change keeps the caret and selection from resetting
                         ' every tick.
                         If TextAreaContent <> TextBody.Text Then TextBody.Text = TextAreaContent
