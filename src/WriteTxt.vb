@@ -84,20 +84,20 @@ Module WriteTxt
         If (reussite) Then Return True
         ' if reussite is true then function is terminate and result is true
         Try
-            FileOpen(1, sFile, OpenMode.Input)
+            FileOpen(1, sFile, OpenMode.Output)
             PrintLine(1, texte)
             FileClose(1)
             reussite = True
         Catch ex As Exception
-
+            FileClose(1)
         End Try
         ' if reussite=false -> try a other method
         Try
             ' File.Create truncates an existing file. GetBytes does not add a byte order mark.
-            Dim fs As System.IO.FileStream = System.IO.File.Create(sFile)
-            Dim info As Byte() = (New System.Text.UTF8Encoding(True)).GetBytes(texte)
-            fs.Write(info, 0, info.Length)
-            fs.Close()
+            Using fs As System.IO.FileStream = System.IO.File.Create(sFile)
+                Dim info As Byte() = (New System.Text.UTF8Encoding(True)).GetBytes(texte)
+                fs.Write(info, 0, info.Length)
+            End Using
             reussite = True
         Catch ex As Exception
 
