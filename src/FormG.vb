@@ -29,7 +29,7 @@ Public Class FormG
         fn = fn.Replace("é", "e")
         fn = fn.Replace("è", "e")
         fn = fn.Replace("ê", "e")
-        fn = fn.Replace("à", "e")
+        fn = fn.Replace("à", "a")
         fn = fn.Replace("/", "_")
         fn = fn.Replace("\", "_")
         fn = fn.Replace("-", "_")
@@ -174,6 +174,8 @@ Public Class FormG
             zip.Save(winDialog.FileName)
             MsgBox("Export OK")
         End If
+        winDialog.Dispose()
+        zip.Dispose()
 
     End Sub
 
