@@ -12,10 +12,13 @@ Public Class FormG
 
     Private Sub BtnSelectImage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSelectImage.Click
 
-        imageSrc = aquisitionFichiersExt.aquerirImg()
+        ' Cancel gives "", which keeps the image chosen before.
+        Dim choice As String = aquisitionFichiersExt.aquerirImg()
+        If choice <> "" Then imageSrc = choice
         If File.Exists(WriteTxt.UserFolder & "\Temp\" & imageSrc) Then
             PictureOverview.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(WriteTxt.UserFolder & "\Temp\" & imageSrc)))
-            FileCopy(WriteTxt.UserFolder & "\Temp\" & imageSrc, WriteTxt.UserFolder & "\Temp\" & NameRatio() & ".jpg")
+            ' An image that already has the extension's name is its own copy.
+            If StrComp(imageSrc, NameRatio() & ".jpg", CompareMethod.Text) <> 0 Then FileCopy(WriteTxt.UserFolder & "\Temp\" & imageSrc, WriteTxt.UserFolder & "\Temp\" & NameRatio() & ".jpg")
         End If
     End Sub
 

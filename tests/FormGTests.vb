@@ -108,9 +108,17 @@ Public Class FormGTests
         Dim chosen = File.ReadAllBytes(dialogAnswer)
         Assert.Equal(chosen, File.ReadAllBytes(UserPath("Temp", "pocket.jpg")))
         Assert.Equal(chosen, File.ReadAllBytes(UserPath("Temp", "CNC.jpg")))
-        ' The page then takes the chosen image instead of the default one.
+        ' A second choice that is cancelled keeps the first, which the page takes instead of the
+        ' default one.
+        dialogAnswer = Nothing
+        form.BtnSelectImage.PerformClick()
         form.GenerateHTMLExtension()
         Assert.Equal(chosen, File.ReadAllBytes(UserPath("RenderHTML", "CNC.jpg")))
+        ' An image that already has the extension's name is not copied onto itself.
+        form.TextName.Text = "pocket"
+        dialogAnswer = Path.Combine(root, "pocket.jpg")
+        form.BtnSelectImage.PerformClick()
+        Assert.Equal(chosen, File.ReadAllBytes(UserPath("Temp", "pocket.jpg")))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
