@@ -18,7 +18,7 @@ Public Class FormG
         If File.Exists(WriteTxt.UserFolder & "\Temp\" & imageSrc) Then
             PictureOverview.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(WriteTxt.UserFolder & "\Temp\" & imageSrc)))
             ' An image that already has the extension's name is its own copy.
-            If StrComp(imageSrc, NameRatio() & ".jpg", CompareMethod.Text) <> 0 Then FileCopy(WriteTxt.UserFolder & "\Temp\" & imageSrc, WriteTxt.UserFolder & "\Temp\" & NameRatio() & ".jpg")
+            If StrComp(imageSrc, ExtensionFileName() & ".jpg", CompareMethod.Text) <> 0 Then FileCopy(WriteTxt.UserFolder & "\Temp\" & imageSrc, WriteTxt.UserFolder & "\Temp\" & ExtensionFileName() & ".jpg")
         End If
     End Sub
 
@@ -26,7 +26,7 @@ Public Class FormG
     ''' The HTML file, the image copy, the image URL and the ZIP entries all use this name, so they
     ''' must stay in step. Example: " My Pocket-1 " gives "My_Pocket_1".
     ''' </summary>
-    Function NameRatio() As String
+    Function ExtensionFileName() As String
         Dim fn As String = TextName.Text.Trim()
         fn = fn.Replace(" ", "_")
         fn = fn.Replace("é", "e")
@@ -40,7 +40,7 @@ Public Class FormG
     End Function
 
     Sub GenerateHTMLExtension()
-        Dim path As String = WriteTxt.UserFolder & "\RenderHTML\" & NameRatio() & ".html"
+        Dim path As String = WriteTxt.UserFolder & "\RenderHTML\" & ExtensionFileName() & ".html"
 
         Dim html As String = WriteTxt.LireTexte(Application.StartupPath & "\base_html\template.html")
         Dim imgurl As String
@@ -65,7 +65,7 @@ Public Class FormG
 
         html = html.Replace("{variables}", variables)
 
-        Dim pimage As String = WriteTxt.UserFolder & "\RenderHTML\" & NameRatio() & ".jpg"
+        Dim pimage As String = WriteTxt.UserFolder & "\RenderHTML\" & ExtensionFileName() & ".jpg"
         ' Without a selected image the default one is copied, so the image file that export adds
         ' to the ZIP always exists.
         If File.Exists(WriteTxt.UserFolder & "\Temp\" & imageSrc) Then
@@ -74,7 +74,7 @@ Public Class FormG
             FileCopy(Application.StartupPath & "\base_html\temp.jpg", pimage)
         End If
 
-        imgurl = NameRatio() & ".jpg"
+        imgurl = ExtensionFileName() & ".jpg"
         html = html.Replace("{images}", imgurl)
 
         variables = recupVarJs(Var1, "Var1")
@@ -141,7 +141,7 @@ Public Class FormG
         GenerateHTMLExtension()
 
         Dim custom As CustomScripts
-        Dim path As String = WriteTxt.UserFolder & "\RenderHTML\" & NameRatio() & ".html"
+        Dim path As String = WriteTxt.UserFolder & "\RenderHTML\" & ExtensionFileName() & ".html"
         custom = New CustomScripts
         custom.URLFILE = path
         custom.Show()
@@ -153,10 +153,10 @@ Public Class FormG
         ' The page is rebuilt first, so the ZIP holds the current form content.
         GenerateHTMLExtension()
 
-        Dim path As String = WriteTxt.UserFolder & "\RenderHTML\" & NameRatio() & ".html"
+        Dim path As String = WriteTxt.UserFolder & "\RenderHTML\" & ExtensionFileName() & ".html"
         Dim dir As String = Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
 
-        Dim imgpath As String = WriteTxt.UserFolder & "\RenderHTML\" & NameRatio() & ".jpg"
+        Dim imgpath As String = WriteTxt.UserFolder & "\RenderHTML\" & ExtensionFileName() & ".jpg"
 
         Dim tmppath As String = WriteTxt.UserFolder & "\tempexport"
 
