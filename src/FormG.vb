@@ -154,11 +154,8 @@ Public Class FormG
         GenerateHTMLExtension()
 
         Dim path As String = WriteTxt.UserFolder & "\RenderHTML\" & ExtensionFileName() & ".html"
-        Dim dir As String = Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
 
         Dim imgpath As String = WriteTxt.UserFolder & "\RenderHTML\" & ExtensionFileName() & ".jpg"
-
-        Dim tmppath As String = WriteTxt.UserFolder & "\tempexport"
 
         Dim zip As New ZipFile()
 

@@ -127,8 +127,6 @@ Module WriteTxt
                 bb = Replace(bb, "\", "")
                 'test if rep. or file
                 If (System.IO.File.Exists(file) And (bb.IndexOf(".xml") <> -1 Or bb.IndexOf(".html") <> -1 Or bb.IndexOf(".png") <> -1 Or bb.IndexOf(".jpg") <> -1)) Then
-                    Dim nom_f As String
-                    nom_f = bb
                     If (Up) Then
                         CopieFileExecuteUp(file, FolderDest + "\" + bb) 'copy content of rep.
                     Else
